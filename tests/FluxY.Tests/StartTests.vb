@@ -16,24 +16,12 @@ Public Class StartTests
 
     <Fact>
     Public Sub ShowsItsMessageAndEndsOutsideTheScriptsFolder()
-        Using program = Window.Start(Window.NewFolder())
-            Dim box = Window.WaitForWindow("^FluxY$")
-            Threading.Thread.Sleep(1000)
-            Assert.False(program.HasExited)
-            Window.Xdotool("key --window " & box & " Return")
-            Assert.True(program.WaitForExit(30000))
-        End Using
+        Assert.True(Window.EndsAfter(Window.NewFolder(), "^FluxY$", "key --window {0} Return"))
     End Sub
 
     <Fact>
     Public Sub ExitEndsTheProgram()
-        Using program = Window.Start(Window.Stubs)
-            Dim button = Window.WaitForWindow("^Exit$")
-            Threading.Thread.Sleep(1000)
-            Assert.False(program.HasExited)
-            Window.Xdotool("mousemove --window " & button & " 5 5 click 1")
-            Assert.True(program.WaitForExit(30000))
-        End Using
+        Assert.True(Window.EndsAfter(Window.Stubs, "^Exit$", "mousemove --window {0} 5 5 click 1"))
     End Sub
 
 End Class

@@ -72,10 +72,22 @@ Module Window
         Return Application.OpenForms.OfType(Of OutputMessages)().Single()
     End Function
 
-    ''' <summary>Starts the built program in a folder, as a user does, in a process of its own.</summary>
-    Public Function Start(folder As String) As Process
+    ''' <summary>
+    ''' Starts the built program in a folder, as a user does, in a process of its own; waits while it
+    ''' runs for the window of that name, does to it what the xdotool action says, and tells whether
+    ''' the program then ended.
+    ''' </summary>
+    Public Function EndsAfter(folder As String, name As String, action As String) As Boolean
         Dim program = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FluxY.exe")
-        Return Process.Start(New ProcessStartInfo("mono", """" & program & """") With {.WorkingDirectory = folder, .UseShellExecute = False})
+        Using running = Process.Start(New ProcessStartInfo("mono", """" & program & """") With {.WorkingDirectory = folder, .UseShellExecute = False})
+            Dim found = WaitForWindow(name)
+            Threading.Thread.Sleep(1000)
+            Assert.False(running.HasExited)
+            Xdotool(String.Format(action, found))
+            Dim ended = running.WaitForExit(30000)
+            If Not ended Then running.Kill()
+            Return ended
+        End Using
     End Function
 
     Public Function Xdotool(arguments As String) As String
