@@ -5,9 +5,9 @@ Public Class FluxY
     Private Sub AbundanceCorrector_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         MSDataFile.BackColor = Color.White
-        ' This is the launch working directory, not necessarily the folder of the executable. The
-        ' script check below depends on it.
-        applicationpath = Environment.CurrentDirectory
+        ' This is the folder of the executable, wherever it was started from. The script check
+        ' below depends on it.
+        applicationpath = My.Application.Info.DirectoryPath
 
         If Not My.Computer.FileSystem.FileExists(applicationpath & "\correctMS.pl") Then
             ' End stops the process at once without closing the form normally.

@@ -15,13 +15,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub ShowsItsMessageAndEndsOutsideTheScriptsFolder()
-        Assert.True(Window.EndsAfter(Window.NewFolder(), "^FluxY$", "key --window {0} Return"))
+    Public Sub ShowsItsMessageAndEndsWhereTheScriptIsNotBesideIt()
+        Dim program = Window.NewFolder()
+        For Each built In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory).Where(Function(f) Path.GetFileName(f) <> "correctMS.pl")
+            File.Copy(built, Path.Combine(program, Path.GetFileName(built)))
+        Next
+        Assert.True(Window.EndsAfter(program, Window.Stubs, "^FluxY$", "key --window {0} Return"))
     End Sub
 
     <Fact>
-    Public Sub ExitEndsTheProgram()
-        Assert.True(Window.EndsAfter(Window.Stubs, "^Exit$", "mousemove --window {0} 5 5 click 1"))
+    Public Sub StartsFromAnotherFolderAndExitEndsIt()
+        Assert.True(Window.EndsAfter(AppDomain.CurrentDomain.BaseDirectory, Window.NewFolder(), "^Exit$", "mousemove --window {0} 5 5 click 1"))
     End Sub
 
 End Class

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Opens the FluxY window as the program does, from the folder that holds correctMS.pl, with
+''' Opens the FluxY window as the program does, with correctMS.pl beside it (the build copies it) and
 ''' stubs/ on PATH so that Run and Help find cmd; and drives what a user does outside the window.
 ''' </summary>
 Module Window
@@ -17,7 +17,6 @@ Module Window
     End Function
 
     Public Function Open() As FluxY
-        Environment.CurrentDirectory = Stubs
         Dim form As New FluxY
         form.Show()
         Return form
@@ -73,12 +72,12 @@ Module Window
     End Function
 
     ''' <summary>
-    ''' Starts the built program in a folder, as a user does, in a process of its own; waits while it
-    ''' runs for the window of that name, does to it what the xdotool action says, and tells whether
-    ''' the program then ended.
+    ''' Starts the program that lies in one folder from another, as a user does, in a process of its
+    ''' own; waits while it runs for the window of that name, does to it what the xdotool action says,
+    ''' and tells whether the program then ended.
     ''' </summary>
-    Public Function EndsAfter(folder As String, name As String, action As String) As Boolean
-        Dim program = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FluxY.exe")
+    Public Function EndsAfter(programFolder As String, folder As String, name As String, action As String) As Boolean
+        Dim program = Path.Combine(programFolder, "FluxY.exe")
         Using running = Process.Start(New ProcessStartInfo("mono", """" & program & """") With {.WorkingDirectory = folder, .UseShellExecute = False})
             Dim found = WaitForWindow(name)
             Threading.Thread.Sleep(1000)
