@@ -108,6 +108,8 @@ Public Class FluxY
         Else
             ProtonGain.Enabled = False
             ProtonLoss.Enabled = False
+            ProtonGain.Checked = False
+            ProtonLoss.Checked = False
         End If
 
     End Sub

@@ -59,6 +59,19 @@ Public Class RunTests
     End Sub
 
     <Fact>
+    Public Sub RunAsksForNoProtonCorrectionOnceItIsTurnedOff()
+        Dim data = Window.NewFolder()
+        Using form = OpenOnData(data)
+            form.ProtonCorr.Checked = True
+            form.ProtonGain.Checked = True
+            form.ProtonCorr.Checked = False
+            form.GenerateButton.PerformClick()
+            Window.Output().Close()
+            Assert.Contains("Proton Gain (M+1): N", File.ReadAllText(Path.Combine(data, "config.txt")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HelpShowsTheScriptsUsage()
         Using form = Window.Open()
             form.Help.PerformClick()
