@@ -272,9 +272,9 @@ Public Class FluxY
         Dim outputfilter() As String
 
         outputfilter = Split(output, Chr(13) & Chr(10))
-        ' Output with no CRLF at all, empty or a single line, counts as success and is replaced by
-        ' this message. Anything longer is shown as the script's own messages.
-        If outputfilter.Length = 1 Then output = "Data Processing completed without errors." & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "The resulting data can be found in following directory:" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & vbTab & filepath & Chr(13) & Chr(10)
+        ' Empty output counts as success and is replaced by this message. Anything printed, a single
+        ' line with no CRLF too, is shown as the script's own messages.
+        If outputfilter.Length = 1 AndAlso outputfilter(0) = "" Then output = "Data Processing completed without errors." & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "The resulting data can be found in following directory:" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & vbTab & filepath & Chr(13) & Chr(10)
         CommitPath.output = output
 
         OutputMessages.Show()

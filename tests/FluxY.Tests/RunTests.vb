@@ -59,6 +59,18 @@ Public Class RunTests
     End Sub
 
     <Fact>
+    Public Sub RunShowsTheScriptsOneLineWithoutALineEnd()
+        Using form = OpenOnData(Window.NewFolder())
+            form.applicationpath = Window.NewFolder()
+            File.WriteAllText(Path.Combine(form.applicationpath, "correctMS.pl"), "print 'Error: ms.txt holds no data';")
+            form.GenerateButton.PerformClick()
+            Dim shown = Window.Output().RichTextBox1.Text
+            Window.Output().Close()
+            Assert.Equal("Error: ms.txt holds no data", shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RunAsksForNoProtonCorrectionOnceItIsTurnedOff()
         Dim data = Window.NewFolder()
         Using form = OpenOnData(data)
