@@ -51,9 +51,7 @@ Public Class RunTests
         Using form = OpenOnData(Window.NewFolder())
             form.Biomass.Checked = True
             form.BiomassFile.Text = "ob.txt"
-            form.GenerateButton.PerformClick()
-            Dim shown = Window.Output().RichTextBox1.Text
-            Window.Output().Close()
+            Dim shown = Window.ShownAfter(form.GenerateButton)
             Assert.Equal("- OB Data File file not found: ob.txt", shown.Trim())
         End Using
     End Sub
@@ -63,9 +61,7 @@ Public Class RunTests
         Using form = OpenOnData(Window.NewFolder())
             form.applicationpath = Window.NewFolder()
             File.WriteAllText(Path.Combine(form.applicationpath, "correctMS.pl"), "print 'Error: ms.txt holds no data';")
-            form.GenerateButton.PerformClick()
-            Dim shown = Window.Output().RichTextBox1.Text
-            Window.Output().Close()
+            Dim shown = Window.ShownAfter(form.GenerateButton)
             Assert.Equal("Error: ms.txt holds no data", shown)
         End Using
     End Sub
@@ -86,9 +82,7 @@ Public Class RunTests
     <Fact>
     Public Sub HelpShowsTheScriptsUsage()
         Using form = Window.Open()
-            form.Help.PerformClick()
-            Dim shown = Window.Output().RichTextBox1.Text
-            Window.Output().Close()
+            Dim shown = Window.ShownAfter(form.Help)
             Assert.StartsWith("usage: correctMS.pl", shown)
             Assert.Contains("MS Data File Name", shown)
         End Using

@@ -71,6 +71,14 @@ Module Window
         Return Application.OpenForms.OfType(Of OutputMessages)().Single()
     End Function
 
+    ''' <summary>Presses the button and returns what the output window then shows, closing it.</summary>
+    Public Function ShownAfter(button As Button) As String
+        button.PerformClick()
+        Dim shown = Output().RichTextBox1.Text
+        Output().Close()
+        Return shown
+    End Function
+
     ''' <summary>
     ''' Starts the program that lies in one folder from another, as a user does, in a process of its
     ''' own; waits while it runs for the window of that name, does to it what the xdotool action says,
