@@ -271,10 +271,10 @@ Public Class FluxY
 
         Dim outputfilter() As String
 
-        outputfilter = Split(output, Chr(13) & Chr(10))
+        outputfilter = Split(output, vbCrLf)
         ' Empty output counts as success and is replaced by this message. Anything printed, a single
         ' line with no CRLF too, is shown as the script's own messages.
-        If outputfilter.Length = 1 AndAlso outputfilter(0) = "" Then output = "Data Processing completed without errors." & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "The resulting data can be found in following directory:" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & vbTab & filepath & Chr(13) & Chr(10)
+        If outputfilter.Length = 1 AndAlso outputfilter(0) = "" Then output = "Data Processing completed without errors." & vbCrLf & vbCrLf & "The resulting data can be found in following directory:" & vbCrLf & vbCrLf & vbTab & filepath & vbCrLf
         CommitPath.output = output
 
         OutputMessages.Show()
@@ -321,13 +321,13 @@ Public Class FluxY
         cmdOut = SROutput.ReadToEnd
         SRInput.Close()
         SROutput.Close()
-        errfilter = Split(cmdOut, Chr(13) & Chr(10))
+        errfilter = Split(cmdOut, vbCrLf)
         ' The last two lines of the captured output belong to cmd's handling of the trailing
         ' "exit", not to the script, so they are dropped.
         System.Array.Resize(errfilter, errfilter.Length - 2)
         ' The first six lines are cmd's startup text and its echo of the two commands sent to it.
         ' If fewer than eight lines come back, the count goes negative and String.Join throws.
-        cmdOut = String.Join(Chr(13) & Chr(10), errfilter, 6, errfilter.Length - 6)
+        cmdOut = String.Join(vbCrLf, errfilter, 6, errfilter.Length - 6)
 
         Return cmdOut
 
