@@ -26,7 +26,7 @@ Public Class RunTests
             form.ProtonLoss.Checked = True
             form.GenerateModelData.Checked = True
             form.GenerateFormat.SelectedItem = "OpenFlux"
-            form.GenerateButton.PerformClick()
+            Dim shown = Window.ShownAfter(form.GenerateButton)
             Assert.Equal(String.Join(ControlChars.CrLf, {
                 "//Data Related Options: ", "MS Data File Name: ms.txt", "MS Data File Type: QL", "     MS Data Type: FA", "",
                 "Derivatizing Agent: TMS", "", "Type of Data to Process [A|R]: A", "Number of replicate data sets: 2",
@@ -39,8 +39,6 @@ Public Class RunTests
                 "    Generate Model Data: Y", "      - Generate Format: OF", "      - In Model Files : N", "          - Append Data: N", "          - Model Files: ",
                 "//Other:", " S.D. Additive Constant: 0.0025"}), File.ReadAllText(Path.Combine(data, "config.txt")))
             Assert.True(File.Exists(Path.Combine(data, "correctMS.log")))
-            Dim shown = Window.Output().RichTextBox1.Text
-            Window.Output().Close()
             Assert.Contains("Data Processing completed without errors.", shown)
             Assert.Contains(data, shown)
         End Using
